@@ -15,7 +15,7 @@ Partial Public Class mFrmMT1201
 
 #Region " フォーム負荷 "
 
-    Private Sub FrmMT1201_Shown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FrmMT1201_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
 
 
         ' =============================
@@ -298,7 +298,7 @@ Partial Public Class mFrmMT1201
         ' The cancel flag lasts for a single Leave and is cleared on every exit from a field.
         mblnChk_Cancel = False
 
-        ' TabIndex is used both as the cntTextBox slot and for the comparison with gintLastNns, so
+        ' TabIndex is used both as the cntTextBox slot and for the comparison with gintLastWelvolor, so
         ' each box's TabIndex must equal its slot number.
         Dim intP As Integer = CType(sender, NnsTextBox.NnsTextBox).TabIndex
 
@@ -306,7 +306,7 @@ Partial Public Class mFrmMT1201
         mconCONTROL = Me.ActiveControl
         ' ***
 
-        If gintLastNns = intP Then
+        If gintLastWelvolor = intP Then
 
             ' Automatic next-field movement is switched off while focus goes to the 実行 key, then
             ' switched back on. Leaving the last field therefore lands on F12 instead of wrapping

@@ -121,7 +121,7 @@ Partial Public Class mFrmMT1201
 
 #Region " ファンクションキーによる処理 "
 #Region " Key Down"
-    Private Sub FrmMT1201_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub FrmMT1201_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         'Shiftキーが押されたか調べる
         If e.KeyCode = Keys.ShiftKey Then
             CntFP.cntsubFP_Disp(2)              'メニューの表示
@@ -160,7 +160,7 @@ Partial Public Class mFrmMT1201
     End Sub
 #End Region
 #Region " Key Up"
-    Private Sub FrmMT1201_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub FrmMT1201_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
         'Shiftキーが放されたか調べる
         If e.KeyCode = Keys.ShiftKey Then
             CntFP.cntsubFP_Disp(1)              'メニューの非表示

@@ -1212,7 +1212,7 @@ Partial Class mFrmMT1201
         Me.txtＦＡＸ.NnsMaxByte = 15
         Me.txtＦＡＸ.NnsMaxValue = New Decimal(New Integer() {1, 0, 0, 0})
         Me.txtＦＡＸ.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtＦＡＸ.NnsMode = CType([Enum].Parse(GetType(NnsTextBox.NnsTextBox.USE_MODE), "文字・英数・記号型"), NnsTextBox.NnsTextBox.USE_MODE)
+        Me.txtＦＡＸ.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.文字_英数_記号型
         Me.txtＦＡＸ.NnsMsg = ""
         Me.txtＦＡＸ.NnsNextFocus = True
         Me.txtＦＡＸ.NnsOnlyChar = "0,1,2,3,4,5,6,7,8,9,-"
@@ -1246,7 +1246,7 @@ Partial Class mFrmMT1201
         Me.txt電話番号.NnsMaxByte = 15
         Me.txt電話番号.NnsMaxValue = New Decimal(New Integer() {1, 0, 0, 0})
         Me.txt電話番号.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txt電話番号.NnsMode = CType([Enum].Parse(GetType(NnsTextBox.NnsTextBox.USE_MODE), "文字・英数・記号型"), NnsTextBox.NnsTextBox.USE_MODE)
+        Me.txt電話番号.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.文字_英数_記号型
         Me.txt電話番号.NnsMsg = ""
         Me.txt電話番号.NnsNextFocus = True
         Me.txt電話番号.NnsOnlyChar = "0,1,2,3,4,5,6,7,8,9,-"
@@ -1272,7 +1272,7 @@ Partial Class mFrmMT1201
         Me.txt住所2.NnsMaxByte = 50
         Me.txt住所2.NnsMaxValue = New Decimal(New Integer() {2, 0, 0, 0})
         Me.txt住所2.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txt住所2.NnsMode = CType([Enum].Parse(GetType(NnsTextBox.NnsTextBox.USE_MODE), "文字・英数・記号型"), NnsTextBox.NnsTextBox.USE_MODE)
+        Me.txt住所2.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.文字_英数_記号型
         Me.txt住所2.NnsMsg = ""
         Me.txt住所2.NnsNextFocus = True
         Me.txt住所2.NnsOnlyChar = ""
@@ -1299,7 +1299,7 @@ Partial Class mFrmMT1201
         Me.txt住所1.NnsMaxByte = 50
         Me.txt住所1.NnsMaxValue = New Decimal(New Integer() {9999, 0, 0, 0})
         Me.txt住所1.NnsMinValue = New Decimal(New Integer() {1, 0, 0, 0})
-        Me.txt住所1.NnsMode = CType([Enum].Parse(GetType(NnsTextBox.NnsTextBox.USE_MODE), "文字・英数・記号型"), NnsTextBox.NnsTextBox.USE_MODE)
+        Me.txt住所1.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.文字_英数_記号型
         Me.txt住所1.NnsMsg = "入力は 1-9999　です。"
         Me.txt住所1.NnsNextFocus = True
         Me.txt住所1.NnsOnlyChar = ""
@@ -1325,7 +1325,7 @@ Partial Class mFrmMT1201
         Me.txt郵便番号.NnsMaxByte = 8
         Me.txt郵便番号.NnsMaxValue = New Decimal(New Integer() {99999999, 0, 0, 0})
         Me.txt郵便番号.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txt郵便番号.NnsMode = CType([Enum].Parse(GetType(NnsTextBox.NnsTextBox.USE_MODE), "文字・英数・記号・日付型"), NnsTextBox.NnsTextBox.USE_MODE)
+        Me.txt郵便番号.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.文字_英数_記号_日付型
         Me.txt郵便番号.NnsMsg = ""
         Me.txt郵便番号.NnsNextFocus = True
         Me.txt郵便番号.NnsOnlyChar = ""
@@ -1351,7 +1351,7 @@ Partial Class mFrmMT1201
         Me.txt会社名.NnsMaxByte = 50
         Me.txt会社名.NnsMaxValue = New Decimal(New Integer() {9999, 0, 0, 0})
         Me.txt会社名.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txt会社名.NnsMode = CType([Enum].Parse(GetType(NnsTextBox.NnsTextBox.USE_MODE), "文字・英数・記号型"), NnsTextBox.NnsTextBox.USE_MODE)
+        Me.txt会社名.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.文字_英数_記号型
         Me.txt会社名.NnsMsg = ""
         Me.txt会社名.NnsNextFocus = True
         Me.txt会社名.NnsOnlyChar = ""

@@ -96,7 +96,7 @@ Partial Public Class mFrmMT1201
     Private mintMax_項目 As Integer = 39                        ' コントロール内の項目数 - 1
     Private mstr画面定義_File As String = "\INI\MT1201_システムマスタメンテ.xml" ' 画面定義パス(Xml)
     Private mstrXml画面定義_File As String
-    Private Shift_JIS As Text.Encoding = Text.Encoding.GetEncoding("Shift_JIS")
+    Private Shift_JIS As System.Text.Encoding = System.Text.Encoding.GetEncoding("Shift_JIS")
     '読み込んだ値を格納する変数 
     Public mXml画面定義 As XmlData = Nothing
     Private serializer As New System.Xml.Serialization.XmlSerializer(GetType(XmlData))
