@@ -121,9 +121,9 @@ Partial Public Class mFrmMT1201
             'ﾀｸﾞ連番
             If mbln有効(14) Then
                 If txtタグ連番.Text.Trim() = "" Then
-                    .mintSNBAN = 0
+                    .mintTGBAN = 0
                 Else
-                    .mintSNBAN = CInt(txtタグ連番.Text.Trim())
+                    .mintTGBAN = CInt(txtタグ連番.Text.Trim())
                 End If
             End If
 
@@ -456,9 +456,9 @@ Partial Public Class mFrmMT1201
 
             'ﾀｸﾞ連番
             If txtタグ連番.Text.Trim() = "" Then
-                .mintSNBAN = 0
+                .mintTGBAN = 0
             Else
-                .mintSNBAN = CInt(txtタグ連番.Text.Trim())
+                .mintTGBAN = CInt(txtタグ連番.Text.Trim())
             End If
 
             '移動連番
@@ -593,9 +593,7 @@ Partial Public Class mFrmMT1201
 
         blnRet = gobjSystm.fncシステム_変更()
 
-        ' The result of the update call is held in blnRet, but this method returns True in every
-        ' case.
-        fnc変更処理 = True
+        fnc変更処理 = blnRet
 
     End Function
 
@@ -627,12 +625,11 @@ Partial Public Class mFrmMT1201
             '削除用に追加
             blnRet = gobjSystm.fncシステム_削除()
 
-            fnc削除処理 = True
+            fnc削除処理 = blnRet
         Else
-            ' A wrong password shows the message and skips the delete. The method still returns
-            ' True on this path.
+            ' A wrong password shows the message and skips the delete.
             MsgBox("パスワードが違います。処理を終了します。")
-            fnc削除処理 = True
+            fnc削除処理 = False
         End If
 
     End Function
