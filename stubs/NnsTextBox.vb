@@ -75,6 +75,12 @@ Namespace NnsTextBox
             MyBase.OnLeave(e)
         End Sub
 
+        ' A refused value keeps the focus in the box.
+        Protected Overrides Sub OnValidating(ByVal e As System.ComponentModel.CancelEventArgs)
+            e.Cancel = NnsErrValue
+            MyBase.OnValidating(e)
+        End Sub
+
         Private Sub sub値チェック()
             Dim strVal As String = Text.Replace("/", "").Replace(":", "").Trim()
             Dim decVal As Decimal
@@ -96,7 +102,6 @@ Namespace NnsTextBox
             NnsErrValueSh = NnsErrValue
             If NnsErrValue Then
                 MsgBox(NnsMsg)
-                BeginInvoke(New MethodInvoker(Sub() Focus()))
             ElseIf strVal <> "" AndAlso Not String.IsNullOrEmpty(NnsFormat) AndAlso NnsMode <= USE_MODE.時間型 Then
                 Text = Format(decVal, NnsFormat)
             End If

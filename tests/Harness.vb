@@ -22,6 +22,7 @@ Public Module Child
     ' Child process: MT1201.Tests.exe Class.Method
     <STAThread()>
     Public Function Main(ByVal args() As String) As Integer
+        Console.SetOut(New StreamWriter(Console.OpenStandardOutput()) With {.AutoFlush = True})
         Dim intDot As Integer = args(0).LastIndexOf("."c)
         Dim scenario As MethodInfo = GetType(Child).Assembly.GetType("MT1201.Tests." & args(0).Substring(0, intDot)).GetMethod(args(0).Substring(intDot + 1))
         Dim driver As New Thread(Sub()
@@ -101,28 +102,58 @@ Public Module Child
         If blnUp Then Post(f, WM_KEYUP, key)
     End Sub
 
-    ' Posts the key and waits until the form has handled it (a dialog it opens stays open).
+    ' Waits until the program has handled what was posted before (a dialog it opened stays open).
+    Public Sub Sync()
+        MainForm().Invoke(Sub()
+                          End Sub)
+    End Sub
+
     Public Sub Press(ByVal f As Form, ByVal key As Keys, Optional ByVal blnUp As Boolean = True)
         PressAsync(f, key, blnUp)
-        f.Invoke(Sub() Application.DoEvents())
+        Sync()
     End Sub
 
     Public Sub Release(ByVal f As Form, ByVal key As Keys)
         Post(f, WM_KEYUP, key)
-        f.Invoke(Sub() Application.DoEvents())
+        Sync()
     End Sub
 
-    ' Types the text into the focused control, character by character (vbCr is Enter).
+    ' Types the text into the focused control, character by character (vbCr is Enter, vbBack Backspace).
     Public Sub Type(ByVal f As Form, ByVal strText As String)
         For Each c As Char In strText
-            If c = vbCr Then Post(f, WM_KEYDOWN, Keys.Enter)
-            Post(f, WM_CHAR, AscW(c))
+            If c = vbCr Or c = vbBack Then
+                Post(f, WM_KEYDOWN, If(c = vbCr, Keys.Enter, Keys.Back))     ' the message loop adds the character
+            Else
+                Post(f, WM_CHAR, AscW(c))
+            End If
         Next
-        f.Invoke(Sub() Application.DoEvents())
+        Sync()
     End Sub
 
     Public Sub FocusBox(ByVal f As Form, ByVal strName As String)
         f.Invoke(Sub() Box(f, strName).Focus())
+    End Sub
+
+    ' Focuses the box, selects its text and types over it.
+    Public Sub Enter(ByVal f As Form, ByVal strName As String, ByVal strText As String)
+        f.Invoke(Sub()
+                     Box(f, strName).Focus()
+                     Box(f, strName).SelectAll()
+                 End Sub)
+        Type(f, strText)
+    End Sub
+
+    Public Function Focused(ByVal f As Form) As String
+        Return OnUI(f, Function() f.ActiveControl.Name)
+    End Function
+
+    ' Waits for the focus, which the program may move after the message that caused it.
+    Public Sub AssertFocus(ByVal f As Form, ByVal strName As String)
+        For i As Integer = 1 To 50
+            If Focused(f) = strName Then Exit Sub
+            Thread.Sleep(100)
+        Next
+        Assert.Equal(strName, Focused(f))
     End Sub
 
     ' Answers the next message box with the button of that result; returns its text.
@@ -130,9 +161,7 @@ Public Module Child
         Dim box As Form = WaitForm("MessageBoxForm")
         Return OnUI(box, Function()
                              Dim strText As String = CStr(box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box))
-                             For Each b As Button In box.Controls.OfType(Of Button)()
-                                 If b.DialogResult = result Then b.PerformClick()
-                             Next
+                             box.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = result.ToString()).PerformClick()
                              Return strText
                          End Function)
     End Function
