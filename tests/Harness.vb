@@ -29,13 +29,20 @@ Public Module Child
                                      Try
                                          scenario.Invoke(Nothing, Nothing)
                                          Finish()
-                                         PressAsync(MainForm(), Keys.F1)
                                      Catch ex As ThreadAbortException
                                      Catch ex As Exception
                                          Console.WriteLine("SCENARIO FAILED: " & ex.ToString())
                                          Console.Out.Flush()
                                          Environment.Exit(1)
                                      End Try
+                                     For i As Integer = 1 To 20          ' F1 closes the program as a user does
+                                         Try
+                                             PressAsync(MainForm(), Keys.F1)
+                                             Exit For
+                                         Catch ex As InvalidOperationException
+                                             Thread.Sleep(100)
+                                         End Try
+                                     Next
                                  End Sub)
         driver.IsBackground = True
         driver.Start()
@@ -62,8 +69,12 @@ Public Module Child
         Throw New TimeoutException(strType & If(blnGone, " did not close", " did not show"))
     End Function
 
+    ' The main form, once its start (the Shown handler) has run or waits on a dialog.
     Public Function MainForm() As Form
-        Return WaitForm("mFrmMT1201")
+        Dim f As Form = WaitForm("mFrmMT1201")
+        f.Invoke(Sub()
+                 End Sub)
+        Return f
     End Function
 
     Public Function OnUI(Of T)(ByVal f As Form, ByVal fn As Func(Of T)) As T
@@ -103,9 +114,13 @@ Public Module Child
     End Sub
 
     ' Waits until the program has handled what was posted before (a dialog it opened stays open).
+    ' Twice, as a key message adds its character message behind the first.
+    ' Twice, as a key message adds its character message behind the first.
     Public Sub Sync()
-        MainForm().Invoke(Sub()
-                          End Sub)
+        For i As Integer = 1 To 2
+            MainForm().Invoke(Sub()
+                              End Sub)
+        Next
     End Sub
 
     Public Sub Press(ByVal f As Form, ByVal key As Keys, Optional ByVal blnUp As Boolean = True)
@@ -149,21 +164,46 @@ Public Module Child
 
     ' Waits for the focus, which the program may move after the message that caused it.
     Public Sub AssertFocus(ByVal f As Form, ByVal strName As String)
-        For i As Integer = 1 To 50
-            If Focused(f) = strName Then Exit Sub
-            Thread.Sleep(100)
-        Next
+        WaitUntil(Function() Focused(f) = strName)
         Assert.Equal(strName, Focused(f))
     End Sub
 
+    ' Waits up to 5 seconds for what the program does after a dialog closes.
+    Public Sub WaitUntil(ByVal cond As Func(Of Boolean))
+        For i As Integer = 1 To 50
+            If cond() Then Exit Sub
+            Thread.Sleep(100)
+        Next
+    End Sub
+
+    ' The texts of the usable function keys, e.g. "F1 終了|F3 中止".
+    Public Function KeyTexts(ByVal f As Form) As String
+        Return OnUI(f, Function() String.Join("|", Field(Of Control)(f, "CntFP").Controls.OfType(Of Button)().Where(Function(b) b.Enabled).Select(Function(b) b.Text.Replace(vbCrLf, " "))))
+    End Function
+
     ' Answers the next message box with the button of that result; returns its text.
+    Private ReadOnly mAnswered As New List(Of Form)
+
     Public Function Answer(ByVal result As DialogResult) As String
-        Dim box As Form = WaitForm("MessageBoxForm")
-        Return OnUI(box, Function()
-                             Dim strText As String = CStr(box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box))
-                             box.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = result.ToString()).PerformClick()
-                             Return strText
-                         End Function)
+        For i As Integer = 1 To 100
+            Dim box As Form = Application.OpenForms.Cast(Of Form)().ToArray().FirstOrDefault(Function(m) m.GetType().Name = "MessageBoxForm" AndAlso m.Visible AndAlso Not mAnswered.Contains(m))
+            If box Is Nothing Then
+                Thread.Sleep(100)
+                Continue For
+            End If
+            Dim strText As String = OnUI(box, Function()
+                                                  Dim btn As Button = box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = result.ToString())
+                                                  If btn Is Nothing Then Return Nothing
+                                                  btn.PerformClick()
+                                                  Return CStr(box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box))
+                                              End Function)
+            If strText IsNot Nothing Then
+                mAnswered.Add(box)
+                Return strText
+            End If
+            Thread.Sleep(100)
+        Next
+        Throw New TimeoutException("no " & result.ToString() & " button")
     End Function
 
     ' Types the number into the password dialog and confirms it.
@@ -212,7 +252,7 @@ Public Module Parent
             Dim blnEnded As Boolean = p.WaitForExit(90000)
             If Not blnEnded Then p.Kill()
             Dim strOut As String = outTask.Result & errTask.Result
-            Assert.True(blnEnded AndAlso strOut.Contains(Marker), strScenario & If(blnEnded, "", " did not end") & ":" & vbLf & strOut)
+            Assert.True(blnEnded AndAlso strOut.Contains(Marker) AndAlso Not strOut.Contains("SCENARIO FAILED"), strScenario & If(blnEnded, "", " did not end") & ":" & vbLf & strOut)
             Return strOut
         End Using
     End Function

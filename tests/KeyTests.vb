@@ -11,10 +11,6 @@ Public Class KeyTests
         Assert.Equal("3", doc.Root.Element("Xml担当Level").Value)
     End Sub
 
-    Private Shared Function KeyTexts(ByVal f As Form) As String
-        Return OnUI(f, Function() String.Join("|", Field(Of Control)(f, "CntFP").Controls.OfType(Of Button)().Where(Function(b) b.Enabled).Select(Function(b) b.Text.Replace(vbCrLf, " "))))
-    End Function
-
     Public Shared Sub FunctionKeys()
         Dim f As Form = MainForm()
         Assert.Equal("F1 終了|F3 中止|F7 変更|F8 削除|F12 実行", KeyTexts(f))

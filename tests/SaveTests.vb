@@ -1,0 +1,134 @@
+Public Class SaveTests
+
+    Private Shared Function Row(ByVal strColumns As String, ByVal intKaisya As Integer) As String
+        Return CStr(Scalar("SELECT concat_ws('|', " & strColumns & ") FROM systm WHERE kaisya = " & intKaisya))
+    End Function
+
+    ' Job 3: F12 on a changed company updates its row; the tag number goes to its own column.
+    <Fact>
+    Public Sub Change_updates_the_row()
+        Reset()
+        Run("SaveTests.Change")
+        Assert.Equal("新しい会社|111|200|333", Row("nm, haban, snban, tgban", 1))
+    End Sub
+
+    Public Shared Sub Change()
+        Dim f As Form = MainForm()
+        Enter(f, "txt会社名", "新しい会社")
+        Enter(f, "txt発注連番", "111" & vbCr)
+        Enter(f, "txtタグ連番", "333" & vbCr)
+        PressAsync(f, Keys.F12)
+        Finish()
+        Assert.Contains("変更登録処理", Answer(DialogResult.Yes))
+    End Sub
+
+    ' A company deleted elsewhere during the change is reported, and nothing is written.
+    <Fact>
+    Public Sub Change_of_a_company_deleted_meanwhile_fails()
+        Reset()
+        Run("SaveTests.ChangeDeleted")
+        Assert.Null(Scalar("SELECT nm FROM systm WHERE kaisya = 1"))
+    End Sub
+
+    Public Shared Sub ChangeDeleted()
+        Dim f As Form = MainForm()
+        Scalar("DELETE FROM systm WHERE kaisya = 1")
+        PressAsync(f, Keys.F12)
+        Answer(DialogResult.Yes)
+        Assert.Contains("まだ登録されていません。", Answer(DialogResult.OK))
+        Finish()
+        Assert.Equal("会社番号 : 1 の登録(削除)に失敗しました。", Answer(DialogResult.OK))
+    End Sub
+
+    ' Job 4: a company number with no row asks to register, shows the defaults, and F12 inserts it.
+    <Fact>
+    Public Sub Register_inserts_the_row()
+        Reset("Xml会社", "2")
+        Run("SaveTests.Register")
+        Assert.Equal("新会社|令和|99|4|930|1|1", Row("nm, gengonm, sime, hajime, s_time, tgban, tanto", 2))
+    End Sub
+
+    ' The start looks the company up twice (leaving the company number box, then once more), so
+    ' the registration prompt comes twice.
+    Private Shared Sub AcceptRegistration()
+        Assert.Contains("新規登録になります。", Answer(DialogResult.Yes))
+        Assert.Contains("新規登録になります。", Answer(DialogResult.Yes))
+    End Sub
+
+    Public Shared Sub Register()
+        AcceptRegistration()
+        Dim f As Form = MainForm()
+        Assert.Equal("[ 新規処理 ]", Field(Of Label)(f, "lbl処理区分").Text)
+        Assert.Equal("令和", Box(f, "txt元号名").Text)
+        Assert.Equal("00:00", Box(f, "txt自動更新開始時間").Text)
+        Enter(f, "txt会社名", "新会社")
+        Enter(f, "txt自動更新開始時間", "930" & vbCr)
+        PressAsync(f, Keys.F12)
+        Finish()
+        Assert.Contains("新規登録処理", Answer(DialogResult.Yes))
+    End Sub
+
+    ' No to the registration prompt ends the program; a company registered meanwhile is reported.
+    <Fact>
+    Public Sub Register_refused_or_registered_meanwhile_writes_nothing()
+        Reset("Xml会社", "2")
+        Run("SaveTests.RegisterNo")
+        Assert.Null(Scalar("SELECT nm FROM systm WHERE kaisya = 2"))
+        Run("SaveTests.RegisterMeanwhile")
+        Assert.Equal("他社", Scalar("SELECT nm FROM systm WHERE kaisya = 2"))
+    End Sub
+
+    Public Shared Sub RegisterNo()
+        WaitForm("MessageBoxForm")
+        Finish()
+        Answer(DialogResult.No)
+    End Sub
+
+    Public Shared Sub RegisterMeanwhile()
+        AcceptRegistration()
+        Dim f As Form = MainForm()
+        Scalar("CREATE TEMP TABLE other AS SELECT * FROM systm WHERE kaisya = 1; UPDATE other SET kaisya = 2, nm = '他社'; INSERT INTO systm SELECT * FROM other")
+        PressAsync(f, Keys.F12)
+        Answer(DialogResult.Yes)
+        Assert.Contains("すでに登録されています。", Answer(DialogResult.OK))
+        Finish()
+        Answer(DialogResult.OK)
+    End Sub
+
+    ' Job 5: F8, F12, the supervisor password deletes the row.
+    <Fact>
+    Public Sub Delete_with_the_supervisor_password_deletes_the_row()
+        Reset()
+        Run("SaveTests.Delete")
+        Assert.Null(Scalar("SELECT nm FROM systm WHERE kaisya = 1"))
+    End Sub
+
+    Public Shared Sub Delete()
+        Dim f As Form = MainForm()
+        Press(f, Keys.F8)
+        PressAsync(f, Keys.F12)
+        Assert.Contains("削除処理", Answer(DialogResult.Yes))
+        Finish()
+        PassWord("9999")
+    End Sub
+
+    ' A wrong password deletes nothing and says so.
+    <Fact>
+    Public Sub Delete_with_a_wrong_password_keeps_the_row()
+        Reset()
+        Run("SaveTests.DeleteWrongPassword")
+        Assert.Equal("株式会社サンプル商事", Scalar("SELECT nm FROM systm WHERE kaisya = 1"))
+    End Sub
+
+    Public Shared Sub DeleteWrongPassword()
+        Dim f As Form = MainForm()
+        Press(f, Keys.F8)
+        PressAsync(f, Keys.F12)
+        Answer(DialogResult.Yes)
+        PassWord("1234")
+        Assert.Equal("パスワードが違います。処理を終了します。", Answer(DialogResult.OK))
+        Finish()
+        Assert.Equal("会社番号 : 1 の登録(削除)に失敗しました。", Answer(DialogResult.OK))
+    End Sub
+
+End Class
