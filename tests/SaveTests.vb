@@ -50,7 +50,7 @@ Public Class SaveTests
 
     ' The start looks the company up twice (leaving the company number box, then once more), so
     ' the registration prompt comes twice.
-    Private Shared Sub AcceptRegistration()
+    Friend Shared Sub AcceptRegistration()
         Assert.Contains("新規登録になります。", Answer(DialogResult.Yes))
         Assert.Contains("新規登録になります。", Answer(DialogResult.Yes))
     End Sub
