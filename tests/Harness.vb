@@ -181,24 +181,19 @@ Public Module Child
         Return OnUI(f, Function() String.Join("|", Field(Of Control)(f, "CntFP").Controls.OfType(Of Button)().Where(Function(b) b.Enabled).Select(Function(b) b.Text.Replace(vbCrLf, " "))))
     End Function
 
-    ' Answers the next message box with the button of that result; returns its text.
     Private ReadOnly mAnswered As New List(Of Form)
 
-    Public Function Answer(ByVal result As DialogResult) As String
+    ' Answers the next message box with the button of that result; returns its text, which must
+    ' hold strExpected where one is given (checked before the answer, which may end the program).
+    Public Function Answer(ByVal result As DialogResult, Optional ByVal strExpected As String = Nothing) As String
         For i As Integer = 1 To 100
             Dim box As Form = Application.OpenForms.Cast(Of Form)().ToArray().FirstOrDefault(Function(m) m.GetType().Name = "MessageBoxForm" AndAlso m.Visible AndAlso Not mAnswered.Contains(m))
-            If box Is Nothing Then
-                Thread.Sleep(100)
-                Continue For
-            End If
-            Dim strText As String = OnUI(box, Function()
-                                                  Dim btn As Button = box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = result.ToString())
-                                                  If btn Is Nothing Then Return Nothing
-                                                  btn.PerformClick()
-                                                  Return CStr(box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box))
-                                              End Function)
-            If strText IsNot Nothing Then
+            Dim btn As Button = If(box Is Nothing, Nothing, OnUI(box, Function() box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = result.ToString())))
+            If btn IsNot Nothing Then
+                Dim strText As String = OnUI(box, Function() CStr(box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box)))
+                If strExpected IsNot Nothing Then Assert.Contains(strExpected, strText)
                 mAnswered.Add(box)
+                box.Invoke(Sub() btn.PerformClick())
                 Return strText
             End If
             Thread.Sleep(100)

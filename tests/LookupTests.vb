@@ -37,7 +37,7 @@ Public Class LookupTests
         For Each strCode As String In {"9999999", vbBack}
             Enter(f, "txt郵便番号", strCode)
             PressAsync(f, Keys.Tab)
-            Assert.Equal("入力された郵便番号は存在しません。", Answer(DialogResult.OK))
+            Answer(DialogResult.OK, "入力された郵便番号は存在しません。")
         Next
     End Sub
 
@@ -111,7 +111,7 @@ Public Class LookupTests
     Public Shared Sub OperatorWrongPassword()
         Dim f As Form = MainForm()
         ChooseOperator(f, "2", "1111")
-        Assert.Equal("パスワードが違います。担当者入力できません", Answer(DialogResult.OK))
+        Answer(DialogResult.OK, "パスワードが違います。担当者入力できません")
         Press(WaitForm("mfrmMASTER_GET"), Keys.Escape)
         WaitForm("mfrmMASTER_GET", blnGone:=True)
         Release(f, Keys.ShiftKey)

@@ -19,7 +19,7 @@ Public Class SaveTests
         Enter(f, "txtタグ連番", "333" & vbCr)
         PressAsync(f, Keys.F12)
         Finish()
-        Assert.Contains("変更登録処理", Answer(DialogResult.Yes))
+        Answer(DialogResult.Yes, "変更登録処理")
     End Sub
 
     ' A company deleted elsewhere during the change is reported, and nothing is written.
@@ -35,9 +35,9 @@ Public Class SaveTests
         Scalar("DELETE FROM systm WHERE kaisya = 1")
         PressAsync(f, Keys.F12)
         Answer(DialogResult.Yes)
-        Assert.Contains("まだ登録されていません。", Answer(DialogResult.OK))
+        Answer(DialogResult.OK, "まだ登録されていません。")
         Finish()
-        Assert.Equal("会社番号 : 1 の登録(削除)に失敗しました。", Answer(DialogResult.OK))
+        Answer(DialogResult.OK, "会社番号 : 1 の登録(削除)に失敗しました。")
     End Sub
 
     ' Job 4: a company number with no row asks to register, shows the defaults, and F12 inserts it.
@@ -51,8 +51,8 @@ Public Class SaveTests
     ' The start looks the company up twice (leaving the company number box, then once more), so
     ' the registration prompt comes twice.
     Friend Shared Sub AcceptRegistration()
-        Assert.Contains("新規登録になります。", Answer(DialogResult.Yes))
-        Assert.Contains("新規登録になります。", Answer(DialogResult.Yes))
+        Answer(DialogResult.Yes, "新規登録になります。")
+        Answer(DialogResult.Yes, "新規登録になります。")
     End Sub
 
     Public Shared Sub Register()
@@ -65,7 +65,7 @@ Public Class SaveTests
         Enter(f, "txt自動更新開始時間", "930" & vbCr)
         PressAsync(f, Keys.F12)
         Finish()
-        Assert.Contains("新規登録処理", Answer(DialogResult.Yes))
+        Answer(DialogResult.Yes, "新規登録処理")
     End Sub
 
     ' No to the registration prompt ends the program; a company registered meanwhile is reported.
@@ -81,7 +81,7 @@ Public Class SaveTests
     Public Shared Sub RegisterNo()
         WaitForm("MessageBoxForm")
         Finish()
-        Answer(DialogResult.No)
+        Answer(DialogResult.No, "新規登録になります。")
     End Sub
 
     Public Shared Sub RegisterMeanwhile()
@@ -90,9 +90,9 @@ Public Class SaveTests
         Scalar("CREATE TEMP TABLE other AS SELECT * FROM systm WHERE kaisya = 1; UPDATE other SET kaisya = 2, nm = '他社'; INSERT INTO systm SELECT * FROM other")
         PressAsync(f, Keys.F12)
         Answer(DialogResult.Yes)
-        Assert.Contains("すでに登録されています。", Answer(DialogResult.OK))
+        Answer(DialogResult.OK, "すでに登録されています。")
         Finish()
-        Answer(DialogResult.OK)
+        Answer(DialogResult.OK, "会社番号 : 2 の登録(削除)に失敗しました。")
     End Sub
 
     ' Job 5: F8, F12, the supervisor password deletes the row.
@@ -107,7 +107,7 @@ Public Class SaveTests
         Dim f As Form = MainForm()
         Press(f, Keys.F8)
         PressAsync(f, Keys.F12)
-        Assert.Contains("削除処理", Answer(DialogResult.Yes))
+        Answer(DialogResult.Yes, "削除処理")
         Finish()
         PassWord("9999")
     End Sub
@@ -126,9 +126,9 @@ Public Class SaveTests
         PressAsync(f, Keys.F12)
         Answer(DialogResult.Yes)
         PassWord("1234")
-        Assert.Equal("パスワードが違います。処理を終了します。", Answer(DialogResult.OK))
+        Answer(DialogResult.OK, "パスワードが違います。処理を終了します。")
         Finish()
-        Assert.Equal("会社番号 : 1 の登録(削除)に失敗しました。", Answer(DialogResult.OK))
+        Answer(DialogResult.OK, "会社番号 : 1 の登録(削除)に失敗しました。")
     End Sub
 
 End Class

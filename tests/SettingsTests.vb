@@ -13,7 +13,7 @@ Public Class SettingsTests
         PressAsync(f, Keys.F5)
         WaitForm("FrmMT1201_設定")
         PassWord("1")
-        Assert.Equal("パスワードが違います。処理を終了します。", Answer(DialogResult.OK))
+        Answer(DialogResult.OK, "パスワードが違います。処理を終了します。")
         WaitForm("FrmMT1201_設定", blnGone:=True)
         WaitUntil(Function() KeyTexts(f).StartsWith("F1 終了"))
 

@@ -16,4 +16,17 @@ Public Class StartTests
         Assert.Equal("[ 変更処理 ]", Field(Of Label)(f, "lbl処理区分").Text)
     End Sub
 
+    ' An unreachable database says so and ends the program.
+    <Fact>
+    Public Sub Unreachable_database_ends_with_a_message()
+        Reset("Xmlオラクル", "Host=localhost;Port=1;Database=mt1201;Username=mt1201;Password=mt1201")
+        Run("StartTests.NoDatabase")
+    End Sub
+
+    Public Shared Sub NoDatabase()
+        WaitForm("MessageBoxForm")
+        Finish()
+        Answer(DialogResult.OK, "データベースに接続できませんでした。強制終了いたします。")
+    End Sub
+
 End Class
