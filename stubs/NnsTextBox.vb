@@ -75,12 +75,6 @@ Namespace NnsTextBox
             MyBase.OnLeave(e)
         End Sub
 
-        ' A refused value keeps the focus in the box.
-        Protected Overrides Sub OnValidating(ByVal e As System.ComponentModel.CancelEventArgs)
-            e.Cancel = NnsErrValue
-            MyBase.OnValidating(e)
-        End Sub
-
         Private Sub sub値チェック()
             Dim strVal As String = Text.Replace("/", "").Replace(":", "").Trim()
             Dim decVal As Decimal
@@ -98,10 +92,12 @@ Namespace NnsTextBox
                     End Select
                 End If
             End If
+            ' The shared flag follows the box in error: set by its refusal, cleared once it passes.
+            If NnsErrValue OrElse Not blnOK Then NnsErrValueSh = Not blnOK
             NnsErrValue = Not blnOK
-            NnsErrValueSh = NnsErrValue
             If NnsErrValue Then
                 MsgBox(NnsMsg)
+                BeginInvoke(New MethodInvoker(Sub() Focus()))      ' back to this box once the move is done
             ElseIf strVal <> "" AndAlso Not String.IsNullOrEmpty(NnsFormat) AndAlso NnsMode <= USE_MODE.時間型 Then
                 Text = Format(decVal, NnsFormat)
             End If
