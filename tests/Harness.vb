@@ -90,7 +90,7 @@ Public Module Child
     End Function
 
     Public Function Header(ByVal f As Form, ByVal i As Integer) As String
-        Return OnUI(f, Function() CType(f.GetType().GetProperty("CntHP", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f), cntHaedPanel.cntHeadPanel).mcntHP_NAME(i))
+        Return Field(Of cntHaedPanel.cntHeadPanel)(f, "CntHP").mcntHP_NAME(i)
     End Function
 
     Public Function Glob(ByVal strName As String) As Object
@@ -114,7 +114,6 @@ Public Module Child
     End Sub
 
     ' Waits until the program has handled what was posted before (a dialog it opened stays open).
-    ' Twice, as a key message adds its character message behind the first.
     ' Twice, as a key message adds its character message behind the first.
     Public Sub Sync()
         For i As Integer = 1 To 2
