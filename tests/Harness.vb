@@ -236,8 +236,8 @@ Public Module Parent
         doc.Save(SettingsFile)
     End Sub
 
-    ' Runs the scenario in a child process and returns what it printed; fails unless it passed.
-    Public Function Run(ByVal strScenario As String) As String
+    ' Runs the scenario in a child process; fails, with what it printed, unless it passed.
+    Public Sub Run(ByVal strScenario As String)
         Dim psi As New ProcessStartInfo("mono", "--debug """ & Path.Combine(Folder, "MT1201.Tests.exe") & """ " & strScenario) With {
             .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True, .WorkingDirectory = Folder}
         Using p As Process = Process.Start(psi)
@@ -247,8 +247,7 @@ Public Module Parent
             If Not blnEnded Then p.Kill()
             Dim strOut As String = outTask.Result & errTask.Result
             Assert.True(blnEnded AndAlso strOut.Contains(Marker) AndAlso Not strOut.Contains("SCENARIO FAILED"), strScenario & If(blnEnded, "", " did not end") & ":" & vbLf & strOut)
-            Return strOut
         End Using
-    End Function
+    End Sub
 
 End Module
