@@ -69,9 +69,15 @@ Public Module Child
         Throw New TimeoutException(strType & If(blnGone, " did not close", " did not show"))
     End Function
 
-    ' The main form, once its start (the Shown handler) has run or waits on a dialog.
+    ' The main form, once its start (the Shown handler) has run or waits on a dialog. The form is
+    ' Visible before its handle and its start exist; Mono marks it shown when the handler returns.
     Public Function MainForm() As Form
         Dim f As Form = WaitForm("mFrmMT1201")
+        Dim shown As FieldInfo = GetType(Form).GetField("shown_raised", BindingFlags.Instance Or BindingFlags.NonPublic)
+        For i As Integer = 1 To 300
+            If CBool(shown.GetValue(f)) OrElse Application.OpenForms.Cast(Of Form)().ToArray().Any(Function(m) m IsNot f AndAlso m.Visible) Then Exit For
+            Thread.Sleep(100)
+        Next
         f.Invoke(Sub()
                  End Sub)
         Return f
