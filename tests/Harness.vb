@@ -74,10 +74,7 @@ Public Module Child
     Public Function MainForm() As Form
         Dim f As Form = WaitForm("mFrmMT1201")
         Dim shown As FieldInfo = GetType(Form).GetField("shown_raised", BindingFlags.Instance Or BindingFlags.NonPublic)
-        For i As Integer = 1 To 300
-            If CBool(shown.GetValue(f)) OrElse Application.OpenForms.Cast(Of Form)().ToArray().Any(Function(m) m IsNot f AndAlso m.Visible) Then Exit For
-            Thread.Sleep(100)
-        Next
+        WaitUntil(Function() CBool(shown.GetValue(f)) OrElse Application.OpenForms.Cast(Of Form)().ToArray().Any(Function(m) m IsNot f AndAlso m.Visible), 30)
         f.Invoke(Sub()
                  End Sub)
         Return f
@@ -173,9 +170,9 @@ Public Module Child
         Assert.Equal(strName, Focused(f))
     End Sub
 
-    ' Waits up to 5 seconds for what the program does after a dialog closes.
-    Public Sub WaitUntil(ByVal cond As Func(Of Boolean))
-        For i As Integer = 1 To 50
+    ' Waits up to 5 seconds (or the seconds given) for what the program does after a dialog closes.
+    Public Sub WaitUntil(ByVal cond As Func(Of Boolean), Optional ByVal intSeconds As Integer = 5)
+        For i As Integer = 1 To intSeconds * 10
             If cond() Then Exit Sub
             Thread.Sleep(100)
         Next
