@@ -5,6 +5,7 @@ Public Class SaveTests
     End Function
 
     ' Job 3: F12 on a changed company updates its row; the tag number goes to its own column.
+    ' The user moves with Enter, so every stored value on the way must pass its box's check.
     <Fact>
     Public Sub Change_updates_the_row()
         Reset()
@@ -14,9 +15,15 @@ Public Class SaveTests
 
     Public Shared Sub Change()
         Dim f As Form = MainForm()
-        Enter(f, "txt会社名", "新しい会社")
-        Enter(f, "txt発注連番", "111" & vbCr)
-        Enter(f, "txtタグ連番", "333" & vbCr)
+        Type(f, "新しい会社" & vbCr)           ' the start selects 会社名
+        For i As Integer = 1 To 9               ' 郵便番号 to 期首
+            Type(f, vbCr)
+        Next
+        AssertFocus(f, "txt発注連番")
+        Type(f, "111" & vbCr)
+        Type(f, vbCr)
+        AssertFocus(f, "txtタグ連番")
+        Type(f, "333" & vbCr)
         PressAsync(f, Keys.F12)
         Finish()
         Answer(DialogResult.Yes, "変更登録処理")
@@ -45,7 +52,7 @@ Public Class SaveTests
     Public Sub Register_inserts_the_row()
         Reset("Xml会社", "2")
         Run("SaveTests.Register")
-        Assert.Equal("新会社|令和|99|4|930|1|1", Row("nm, gengonm, sime, hajime, s_time, tgban, tanto", 2))
+        Assert.Equal("新会社|令和|18|99|4|930|1|1", Row("nm, gengonm, hosei, sime, hajime, s_time, tgban, tanto", 2))
     End Sub
 
     ' The start looks the company up twice (leaving the company number box, then once more), so
@@ -62,6 +69,9 @@ Public Class SaveTests
         Assert.Equal("令和", Box(f, "txt元号名").Text)
         Assert.Equal("00:00", Box(f, "txt自動更新開始時間").Text)
         Enter(f, "txt会社名", "新会社")
+        FocusBox(f, "txt暦差")
+        Type(f, vbCr)
+        AssertFocus(f, "txt締日")
         Enter(f, "txt自動更新開始時間", "930" & vbCr)
         PressAsync(f, Keys.F12)
         Finish()
