@@ -326,8 +326,6 @@ SKIP_実行終了処理:
             Call MsgBox("会社番号 : " & mintKaisya & " の登録(削除)に失敗しました。")
         End If
 
-        End
-
         Call sub画面初期化()
 
     End Sub

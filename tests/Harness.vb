@@ -7,10 +7,11 @@ Imports Npgsql
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-' The program runs in a child process (main() uses process-wide state once, and a save ends the
-' process with End). The child starts the program's own entry point on its main thread and
-' drives it from a second thread, with key messages posted the way the windowing layer delivers
-' them; the parent test prepares the database and the settings and checks what is left.
+' The program runs in a child process (main() uses process-wide state once, and No to the
+' registration prompt ends the process with End). The child starts the program's own entry
+' point on its main thread and drives it from a second thread, with key messages posted the way
+' the windowing layer delivers them; the parent test prepares the database and the settings and
+' checks what is left.
 Public Module Child
 
     Private ReadOnly mtypXplatUI As Type = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUI")

@@ -25,11 +25,13 @@ Public Class SaveTests
         AssertFocus(f, "txtタグ連番")
         Type(f, "333" & vbCr)
         PressAsync(f, Keys.F12)
-        Finish()
         Answer(DialogResult.Yes, "変更登録処理")
+        AssertFocus(f, "txt会社名")             ' the program stays and the screen starts over
+        Assert.Equal("新しい会社", Box(f, "txt会社名").Text)
     End Sub
 
-    ' A company deleted elsewhere during the change is reported, and nothing is written.
+    ' A company deleted elsewhere during the change is reported, and nothing is written; the
+    ' screen starts over and asks to register it.
     <Fact>
     Public Sub Change_of_a_company_deleted_meanwhile_fails()
         Reset()
@@ -43,8 +45,9 @@ Public Class SaveTests
         PressAsync(f, Keys.F12)
         Answer(DialogResult.Yes)
         Answer(DialogResult.OK, "まだ登録されていません。")
-        Finish()
         Answer(DialogResult.OK, "会社番号 : 1 の登録(削除)に失敗しました。")
+        Finish()
+        Answer(DialogResult.No, "新規登録になります。")
     End Sub
 
     ' Job 4: a company number with no row asks to register, shows the defaults, and F12 inserts it.
@@ -74,8 +77,9 @@ Public Class SaveTests
         AssertFocus(f, "txt締日")
         Enter(f, "txt自動更新開始時間", "930" & vbCr)
         PressAsync(f, Keys.F12)
-        Finish()
         Answer(DialogResult.Yes, "新規登録処理")
+        WaitUntil(Function() Field(Of Label)(f, "lbl処理区分").Text = "[ 変更処理 ]")
+        Assert.Equal("[ 変更処理 ]", Field(Of Label)(f, "lbl処理区分").Text)
     End Sub
 
     ' No to the registration prompt ends the program; a company registered meanwhile is reported.
@@ -101,11 +105,11 @@ Public Class SaveTests
         PressAsync(f, Keys.F12)
         Answer(DialogResult.Yes)
         Answer(DialogResult.OK, "すでに登録されています。")
-        Finish()
         Answer(DialogResult.OK, "会社番号 : 2 の登録(削除)に失敗しました。")
     End Sub
 
-    ' Job 5: F8, F12, the supervisor password deletes the row.
+    ' Job 5: F8, F12, the supervisor password deletes the row; the screen starts over and asks to
+    ' register the company again.
     <Fact>
     Public Sub Delete_with_the_supervisor_password_deletes_the_row()
         Reset()
@@ -118,8 +122,9 @@ Public Class SaveTests
         Press(f, Keys.F8)
         PressAsync(f, Keys.F12)
         Answer(DialogResult.Yes, "削除処理")
-        Finish()
         PassWord("9999")
+        Finish()
+        Answer(DialogResult.No, "新規登録になります。")
     End Sub
 
     ' A wrong password deletes nothing and says so.
@@ -137,7 +142,6 @@ Public Class SaveTests
         Answer(DialogResult.Yes)
         PassWord("1234")
         Answer(DialogResult.OK, "パスワードが違います。処理を終了します。")
-        Finish()
         Answer(DialogResult.OK, "会社番号 : 1 の登録(削除)に失敗しました。")
     End Sub
 
