@@ -1649,7 +1649,7 @@ Partial Class mFrmMT1201
         '
         Me.txt複数税率.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt複数税率.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt複数税率.Location = New System.Drawing.Point(462, 346)
+        Me.txt複数税率.Location = New System.Drawing.Point(732, 480)
         Me.txt複数税率.MaxLength = 1
         Me.txt複数税率.Name = "txt複数税率"
         Me.txt複数税率.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.ハンカクデータ
@@ -1677,7 +1677,7 @@ Partial Class mFrmMT1201
         Me.lbl複数税率.BackColor = System.Drawing.Color.Transparent
         Me.lbl複数税率.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl複数税率.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl複数税率.Location = New System.Drawing.Point(290, 344)
+        Me.lbl複数税率.Location = New System.Drawing.Point(560, 478)
         Me.lbl複数税率.Name = "lbl複数税率"
         Me.lbl複数税率.Size = New System.Drawing.Size(166, 22)
         Me.lbl複数税率.TabIndex = 77
@@ -1689,7 +1689,7 @@ Partial Class mFrmMT1201
         Me.lbl複数税率コメント.BackColor = System.Drawing.Color.Transparent
         Me.lbl複数税率コメント.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl複数税率コメント.ForeColor = System.Drawing.Color.Gray
-        Me.lbl複数税率コメント.Location = New System.Drawing.Point(524, 346)
+        Me.lbl複数税率コメント.Location = New System.Drawing.Point(794, 480)
         Me.lbl複数税率コメント.Name = "lbl複数税率コメント"
         Me.lbl複数税率コメント.Size = New System.Drawing.Size(199, 22)
         Me.lbl複数税率コメント.TabIndex = 76

@@ -14,6 +14,8 @@ Public Class StartTests
         Assert.Equal("1", Header(f, 8))
         Assert.Equal("山田太郎", Header(f, 9))
         Assert.Equal("[ 変更処理 ]", Field(Of Label)(f, "lbl処理区分").Text)
+        Dim note As Control = Field(Of Control)(f, "lbl複数税率コメント")   ' hides no other field
+        Assert.Empty(OnUI(f, Function() f.Controls.Cast(Of Control)().Where(Function(c) c IsNot note AndAlso c.Visible AndAlso c.Bounds.IntersectsWith(note.Bounds)).Select(Function(c) c.Name).ToArray()))
     End Sub
 
     ' An unreachable database says so and ends the program.
