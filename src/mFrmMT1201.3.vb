@@ -330,10 +330,10 @@ Partial Public Class mFrmMT1201
 
             Case 10 '締日
                 ' And binds tighter than Or, so the valid values are 1 to 28, or 99 for month end.
-                ' For example, 15 passes, while 31 is rejected and must be entered as 99. VB does
-                ' not short-circuit here, so CInt runs on every term and non-numeric text throws.
-                If CInt(Me.txt締日.Text) > 0 And CInt(Me.txt締日.Text) < 29 _
-                    Or CInt(Me.txt締日.Text) = 99 Then
+                ' For example, 15 passes, while 31 is rejected and must be entered as 99. An empty
+                ' box reads as 0 through Val and is rejected too.
+                If Val(Me.txt締日.Text) > 0 And Val(Me.txt締日.Text) < 29 _
+                    Or Val(Me.txt締日.Text) = 99 Then
 
                     mblnMsgErrFlag = False
 

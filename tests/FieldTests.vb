@@ -24,7 +24,11 @@ Public Class FieldTests
         PressAsync(f, Keys.Tab)
         Answer(DialogResult.OK, " 締日を設定してください 月末(99)です。")
         AssertFocus(f, "txt締日")
-        Type(f, vbBack & vbBack & "99" & vbCr)
+        Type(f, vbBack & vbBack)                ' an empty box is refused the same way
+        PressAsync(f, Keys.Tab)
+        Answer(DialogResult.OK, " 締日を設定してください 月末(99)です。")
+        AssertFocus(f, "txt締日")
+        Type(f, "99" & vbCr)
         Assert.Equal("99", Box(f, "txt締日").Text)
 
         Enter(f, "txt入力禁止日_仕入", "20261332")
