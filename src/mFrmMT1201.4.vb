@@ -219,6 +219,7 @@ Partial Public Class mFrmMT1201
             Case F設定   '設定(17)
                 Dim frmSetting As FrmMT1201_設定 = New FrmMT1201_設定()
                 frmSetting.ShowDialog()
+                frmSetting.Dispose()
                 frmSetting = Nothing
                 ' Hides the shifted menu again after the settings dialog closes.
                 CntFP.cntsubFP_Disp(1)

@@ -23,7 +23,7 @@ Public Class SettingsTests
         PassWord("9999")
         Assert.Equal("＜＜ システムマスター メンテナンス　設定 ＞＞", Header(dlg, 0))
         Assert.True(OnUI(dlg, Function() dlg.Visible))
-        Press(dlg, Keys.F1)
+        Press(dlg, Keys.F1, blnUp:=False)       ' the closed dialog is disposed before a key-up
         WaitForm("FrmMT1201_設定", blnGone:=True)
         Release(f, Keys.ShiftKey)
     End Sub
