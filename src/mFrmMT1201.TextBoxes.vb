@@ -48,6 +48,12 @@ Partial Public Class mFrmMT1201
     Private WithEvents txt入力禁止日_売上 As NnsTextBox.NnsTextBox
     Private WithEvents txt総額表示端数処理 As NnsTextBox.NnsTextBox
     Private WithEvents txt発注伝票行数 As NnsTextBox.NnsTextBox
+    Private WithEvents txt仕入伝票行数 As NnsTextBox.NnsTextBox
+    Private WithEvents txt移動伝票行数 As NnsTextBox.NnsTextBox
+    Private WithEvents txt売上伝票行数 As NnsTextBox.NnsTextBox
+    Private WithEvents txt棚卸伝票行数 As NnsTextBox.NnsTextBox
+    Private WithEvents txt特売売価限度 As NnsTextBox.NnsTextBox
+    Private WithEvents txt複数税率 As NnsTextBox.NnsTextBox
 #End Region
 
 End Class

@@ -6,13 +6,6 @@ Imports System.IO
 Partial Public Class mFrmMT1201
     Inherits System.Windows.Forms.Form
 
-    Private WithEvents txt仕入伝票行数 As NnsTextBox.NnsTextBox
-    Private WithEvents txt移動伝票行数 As NnsTextBox.NnsTextBox
-    Private WithEvents txt売上伝票行数 As NnsTextBox.NnsTextBox
-    Private WithEvents txt棚卸伝票行数 As NnsTextBox.NnsTextBox
-    Private WithEvents txt特売売価限度 As NnsTextBox.NnsTextBox
-    Private WithEvents txt複数税率 As NnsTextBox.NnsTextBox
-
 #Region " フォーム負荷 "
 
     Private Sub FrmMT1201_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
