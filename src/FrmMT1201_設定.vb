@@ -22,12 +22,11 @@ Public Class FrmMT1201_設定
         'ファンクションキーＯＮ・ＯＦＦ
         'F1:終了, F3:中止, F12:実行
         CntFP.mcntFPintF_FUNC(0) = True
-        ' The literal 1 is the same index as F終了.
-        CntFP.mcntFPintF_FUNC(1) = True
-        CntFP.mcntFPstrL_NAME(1) = "F1"
-        CntFP.mcntFPstrB_NAME(1) = "終了"
-        CntFP.mcntFPcolBColor(1) = System.Drawing.Color.LightCoral
-        CntFP.mcntFPcolFColor(1) = System.Drawing.Color.Black
+        CntFP.mcntFPintF_FUNC(F終了) = True
+        CntFP.mcntFPstrL_NAME(F終了) = "F1"
+        CntFP.mcntFPstrB_NAME(F終了) = "終了"
+        CntFP.mcntFPcolBColor(F終了) = System.Drawing.Color.LightCoral
+        CntFP.mcntFPcolFColor(F終了) = System.Drawing.Color.Black
 
         CntFP.mcntFPintF_FUNC(F中止) = True
         CntFP.mcntFPstrL_NAME(F中止) = "F3"

@@ -100,7 +100,7 @@ Partial Class mFrmMT1201
         Me.lbl会社番号.BackColor = System.Drawing.Color.Transparent
         Me.lbl会社番号.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl会社番号.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl会社番号.Location = New System.Drawing.Point(F実行, 112)
+        Me.lbl会社番号.Location = New System.Drawing.Point(12, 112)
         Me.lbl会社番号.Name = "lbl会社番号"
         Me.lbl会社番号.Size = New System.Drawing.Size(166, 22)
         Me.lbl会社番号.TabIndex = 0
@@ -112,7 +112,7 @@ Partial Class mFrmMT1201
         Me.lbl会社名.BackColor = System.Drawing.Color.Transparent
         Me.lbl会社名.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl会社名.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl会社名.Location = New System.Drawing.Point(F実行, 140)
+        Me.lbl会社名.Location = New System.Drawing.Point(12, 140)
         Me.lbl会社名.Name = "lbl会社名"
         Me.lbl会社名.Size = New System.Drawing.Size(166, 22)
         Me.lbl会社名.TabIndex = 0
@@ -124,7 +124,7 @@ Partial Class mFrmMT1201
         Me.lbl郵便番号.BackColor = System.Drawing.Color.Transparent
         Me.lbl郵便番号.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl郵便番号.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl郵便番号.Location = New System.Drawing.Point(F実行, 168)
+        Me.lbl郵便番号.Location = New System.Drawing.Point(12, 168)
         Me.lbl郵便番号.Name = "lbl郵便番号"
         Me.lbl郵便番号.Size = New System.Drawing.Size(166, 22)
         Me.lbl郵便番号.TabIndex = 0
@@ -136,7 +136,7 @@ Partial Class mFrmMT1201
         Me.lbl住所1.BackColor = System.Drawing.Color.Transparent
         Me.lbl住所1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl住所1.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl住所1.Location = New System.Drawing.Point(F実行, 196)
+        Me.lbl住所1.Location = New System.Drawing.Point(12, 196)
         Me.lbl住所1.Name = "lbl住所1"
         Me.lbl住所1.Size = New System.Drawing.Size(166, 22)
         Me.lbl住所1.TabIndex = 0
@@ -148,7 +148,7 @@ Partial Class mFrmMT1201
         Me.lbl住所2.BackColor = System.Drawing.Color.Transparent
         Me.lbl住所2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl住所2.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl住所2.Location = New System.Drawing.Point(F実行, 224)
+        Me.lbl住所2.Location = New System.Drawing.Point(12, 224)
         Me.lbl住所2.Name = "lbl住所2"
         Me.lbl住所2.Size = New System.Drawing.Size(166, 22)
         Me.lbl住所2.TabIndex = 0
@@ -160,7 +160,7 @@ Partial Class mFrmMT1201
         Me.lbl電話番号.BackColor = System.Drawing.Color.Transparent
         Me.lbl電話番号.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl電話番号.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl電話番号.Location = New System.Drawing.Point(F実行, 252)
+        Me.lbl電話番号.Location = New System.Drawing.Point(12, 252)
         Me.lbl電話番号.Name = "lbl電話番号"
         Me.lbl電話番号.Size = New System.Drawing.Size(166, 22)
         Me.lbl電話番号.TabIndex = 0
@@ -193,7 +193,7 @@ Partial Class mFrmMT1201
         Me.lblＦＡＸ.BackColor = System.Drawing.Color.Transparent
         Me.lblＦＡＸ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblＦＡＸ.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lblＦＡＸ.Location = New System.Drawing.Point(F実行, 280)
+        Me.lblＦＡＸ.Location = New System.Drawing.Point(12, 280)
         Me.lblＦＡＸ.Name = "lblＦＡＸ"
         Me.lblＦＡＸ.Size = New System.Drawing.Size(166, 22)
         Me.lblＦＡＸ.TabIndex = 8
@@ -205,10 +205,10 @@ Partial Class mFrmMT1201
         Me.lbl元号名.BackColor = System.Drawing.Color.Transparent
         Me.lbl元号名.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl元号名.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl元号名.Location = New System.Drawing.Point(F実行, 308)
+        Me.lbl元号名.Location = New System.Drawing.Point(12, 308)
         Me.lbl元号名.Name = "lbl元号名"
         Me.lbl元号名.Size = New System.Drawing.Size(166, 22)
-        Me.lbl元号名.TabIndex = F検索
+        Me.lbl元号名.TabIndex = 11
         Me.lbl元号名.Text = "元号名:"
         Me.lbl元号名.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -217,7 +217,7 @@ Partial Class mFrmMT1201
         Me.lbl暦差.BackColor = System.Drawing.Color.Transparent
         Me.lbl暦差.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl暦差.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl暦差.Location = New System.Drawing.Point(F実行, 336)
+        Me.lbl暦差.Location = New System.Drawing.Point(12, 336)
         Me.lbl暦差.Name = "lbl暦差"
         Me.lbl暦差.Size = New System.Drawing.Size(166, 22)
         Me.lbl暦差.TabIndex = 14
@@ -229,7 +229,7 @@ Partial Class mFrmMT1201
         Me.lbl締日.BackColor = System.Drawing.Color.Transparent
         Me.lbl締日.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl締日.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl締日.Location = New System.Drawing.Point(F実行, 364)
+        Me.lbl締日.Location = New System.Drawing.Point(12, 364)
         Me.lbl締日.Name = "lbl締日"
         Me.lbl締日.Size = New System.Drawing.Size(166, 22)
         Me.lbl締日.TabIndex = 15
@@ -241,7 +241,7 @@ Partial Class mFrmMT1201
         Me.lbl期首.BackColor = System.Drawing.Color.Transparent
         Me.lbl期首.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl期首.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl期首.Location = New System.Drawing.Point(F実行, 392)
+        Me.lbl期首.Location = New System.Drawing.Point(12, 392)
         Me.lbl期首.Name = "lbl期首"
         Me.lbl期首.Size = New System.Drawing.Size(166, 22)
         Me.lbl期首.TabIndex = 18
@@ -253,7 +253,7 @@ Partial Class mFrmMT1201
         Me.lbl発注連番.BackColor = System.Drawing.Color.Transparent
         Me.lbl発注連番.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl発注連番.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl発注連番.Location = New System.Drawing.Point(F実行, 420)
+        Me.lbl発注連番.Location = New System.Drawing.Point(12, 420)
         Me.lbl発注連番.Name = "lbl発注連番"
         Me.lbl発注連番.Size = New System.Drawing.Size(166, 22)
         Me.lbl発注連番.TabIndex = 21
@@ -265,7 +265,7 @@ Partial Class mFrmMT1201
         Me.lbl仕入連番.BackColor = System.Drawing.Color.Transparent
         Me.lbl仕入連番.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl仕入連番.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl仕入連番.Location = New System.Drawing.Point(F実行, 448)
+        Me.lbl仕入連番.Location = New System.Drawing.Point(12, 448)
         Me.lbl仕入連番.Name = "lbl仕入連番"
         Me.lbl仕入連番.Size = New System.Drawing.Size(166, 22)
         Me.lbl仕入連番.TabIndex = 23
@@ -277,7 +277,7 @@ Partial Class mFrmMT1201
         Me.lblタグ連番.BackColor = System.Drawing.Color.Transparent
         Me.lblタグ連番.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblタグ連番.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lblタグ連番.Location = New System.Drawing.Point(F実行, 476)
+        Me.lblタグ連番.Location = New System.Drawing.Point(12, 476)
         Me.lblタグ連番.Name = "lblタグ連番"
         Me.lblタグ連番.Size = New System.Drawing.Size(166, 22)
         Me.lblタグ連番.TabIndex = 26
@@ -289,7 +289,7 @@ Partial Class mFrmMT1201
         Me.lbl移動連番.BackColor = System.Drawing.Color.Transparent
         Me.lbl移動連番.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl移動連番.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl移動連番.Location = New System.Drawing.Point(F実行, 504)
+        Me.lbl移動連番.Location = New System.Drawing.Point(12, 504)
         Me.lbl移動連番.Name = "lbl移動連番"
         Me.lbl移動連番.Size = New System.Drawing.Size(166, 22)
         Me.lbl移動連番.TabIndex = 29
@@ -301,7 +301,7 @@ Partial Class mFrmMT1201
         Me.lbl売上連番.BackColor = System.Drawing.Color.Transparent
         Me.lbl売上連番.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl売上連番.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl売上連番.Location = New System.Drawing.Point(F実行, 532)
+        Me.lbl売上連番.Location = New System.Drawing.Point(12, 532)
         Me.lbl売上連番.Name = "lbl売上連番"
         Me.lbl売上連番.Size = New System.Drawing.Size(166, 22)
         Me.lbl売上連番.TabIndex = 33
@@ -951,7 +951,7 @@ Partial Class mFrmMT1201
         Me.txt請求連番.NnsSelAll = True
         Me.txt請求連番.Nnsﾏｲﾅｽ = False
         Me.txt請求連番.Size = New System.Drawing.Size(90, 22)
-        Me.txt請求連番.TabIndex = F設定
+        Me.txt請求連番.TabIndex = 17
         Me.txt請求連番.Tag = "17"
         Me.txt請求連番.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -1059,7 +1059,7 @@ Partial Class mFrmMT1201
         Me.txt仕入連番.NnsSelAll = True
         Me.txt仕入連番.Nnsﾏｲﾅｽ = False
         Me.txt仕入連番.Size = New System.Drawing.Size(89, 22)
-        Me.txt仕入連番.TabIndex = F担当
+        Me.txt仕入連番.TabIndex = 13
         Me.txt仕入連番.Tag = "13"
         Me.txt仕入連番.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -1086,7 +1086,7 @@ Partial Class mFrmMT1201
         Me.txt発注連番.NnsSelAll = True
         Me.txt発注連番.Nnsﾏｲﾅｽ = False
         Me.txt発注連番.Size = New System.Drawing.Size(89, 22)
-        Me.txt発注連番.TabIndex = F実行
+        Me.txt発注連番.TabIndex = 12
         Me.txt発注連番.Tag = "12"
         Me.txt発注連番.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -1104,7 +1104,7 @@ Partial Class mFrmMT1201
         Me.txt期首.NnsExitCheck = True
         Me.txt期首.NnsFormat = "00"
         Me.txt期首.NnsMaxByte = 2
-        Me.txt期首.NnsMaxValue = New Decimal(New Integer() {F実行, 0, 0, 0})
+        Me.txt期首.NnsMaxValue = New Decimal(New Integer() {12, 0, 0, 0})
         Me.txt期首.NnsMinValue = New Decimal(New Integer() {1, 0, 0, 0})
         Me.txt期首.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.有効範囲
         Me.txt期首.NnsMsg = "入力は 1-12　です。"
@@ -1113,7 +1113,7 @@ Partial Class mFrmMT1201
         Me.txt期首.NnsSelAll = True
         Me.txt期首.Nnsﾏｲﾅｽ = False
         Me.txt期首.Size = New System.Drawing.Size(28, 22)
-        Me.txt期首.TabIndex = F検索
+        Me.txt期首.TabIndex = 11
         Me.txt期首.Tag = "11"
         Me.txt期首.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '

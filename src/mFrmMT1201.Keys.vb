@@ -20,11 +20,10 @@ Partial Public Class mFrmMT1201
             .mintIndex = strData(8)         'Tab順
             .mintTabStop = strData(9)       'Tabストップ
             .mintHome = strData(10)         'HOMEキー有無
-            ' F検索, F実行 and F担当 are 11, 12 and 13, so here they only pick columns 11 to 13 of the
-            ' definition row; strData needs at least 14 elements.
-            .mstrNewSet = strData(F検索).Trim     '新規設定用
-            .mstrMemo1 = strData(F実行).Trim      '予備用
-            .mstrMemo2 = strData(F担当).Trim      '予備用
+            ' The definition row needs all 14 columns.
+            .mstrNewSet = strData(11).Trim     '新規設定用
+            .mstrMemo1 = strData(12).Trim      '予備用
+            .mstrMemo2 = strData(13).Trim      '予備用
         End With
     End Sub
 
@@ -80,13 +79,13 @@ Partial Public Class mFrmMT1201
         txt複数税率.Text = ""
 
         'Fkey初期化 (true:表示する、 false:表示しない )
-        Fkey(1) = True          '終 了
-        Fkey(3) = True          '取 消
-        Fkey(5) = True          '参 照
-        Fkey(6) = True          '追 加
-        Fkey(7) = True          '変 更
-        Fkey(8) = True          '削 除
-        Fkey(9) = False
+        Fkey(F終了) = True          '終 了
+        Fkey(F中止) = True          '取 消
+        Fkey(Fフリー) = True          '参 照
+        Fkey(F新規) = True          '追 加
+        Fkey(F変更) = True          '変 更
+        Fkey(F削除) = True          '削 除
+        Fkey(F出力) = False
         Fkey(F検索) = False         '検 索
         Fkey(F実行) = False         '実 行
         Fkey(F担当) = True          '担 当
@@ -96,7 +95,7 @@ Partial Public Class mFrmMT1201
         mblnChk_Cancel = False
         ' Only modes 0 to 2 from the ini file are applied; any higher value leaves the current
         ' mode unchanged.
-        If ModMT1201_Main.gintIniメンテMode < 3 Then
+        If ModMT1201_Main.gintIniメンテMode < 削除 Then
             mint処理区分 = ModMT1201_Main.gintIniメンテMode '入力モードセットの為
             '処理区分の設定(フォームカラー設定)
             sub処理区分画面設定()
@@ -170,31 +169,31 @@ Partial Public Class mFrmMT1201
 #Region " Fkey"
     Private Sub CntFP_cntFkey_Down(ByVal e As Integer) Handles CntFP.cntFkey_Down
         Select Case e
-            Case 1 '終了(1)
+            Case F終了 '終了(1)
                 subResetErr()                                   'エラーがある場合はエラーリセット関数を通る
                 Close()
-            Case 3 '取消(3)
+            Case F中止 '取消(3)
                 subResetErr()                                   'エラーがある場合はエラーリセット関数を通る
                 '//画面部クリア
                 Call sub画面初期化()
-            Case 5 '参照(5)
+            Case Fフリー '参照(5)
                 '参照処理
-                mint処理区分 = 0    '参照処理
+                mint処理区分 = フリー    '参照処理
                 '処理区分の設定
                 sub処理区分画面設定()
-            Case 6 '追加(6)
+            Case F新規 '追加(6)
                 '追加処理
-                mint処理区分 = 1    '新規処理
+                mint処理区分 = 新規    '新規処理
                 '処理区分の設定
                 sub処理区分画面設定()
-            Case 7 '変更(7)
+            Case F変更 '変更(7)
                 '変更処理
-                mint処理区分 = 2    '訂正処理
+                mint処理区分 = 変更    '訂正処理
                 '処理区分の設定
                 sub処理区分画面設定()
-            Case 8 '削除(8)
+            Case F削除 '削除(8)
                 '削除処理
-                mint処理区分 = 3    '削除処理
+                mint処理区分 = 削除    '削除処理
                 '処理区分の設定
                 sub処理区分画面設定()
                 '検索(11)
@@ -257,27 +256,27 @@ Partial Public Class mFrmMT1201
         Select Case mint処理区分
 
             '参照（フリー）処理
-            Case 0
+            Case フリー
                 Me.BackColor = ModMT1201_Main.gcolBフリー
                 Me.lbl処理区分.ForeColor = ModMT1201_Main.gcolFフリー
                 Me.lbl処理区分.Text = ModMT1201_Main.gstrフリー処理
 
                 '新規処理
-            Case 1
+            Case 新規
                 Me.BackColor = ModMT1201_Main.gcolB新規
                 Me.lbl処理区分.Text = ModMT1201_Main.gstr新規処理
                 Me.lbl処理区分.ForeColor = ModMT1201_Main.gcolF新規
                 Me.lbl処理区分.Text = ModMT1201_Main.gstr新規処理
 
                 '訂正処理
-            Case 2
+            Case 変更
                 Me.BackColor = ModMT1201_Main.gcolB変更
                 Me.lbl処理区分.Text = ModMT1201_Main.gstr新規処理
                 Me.lbl処理区分.ForeColor = ModMT1201_Main.gcolF変更
                 Me.lbl処理区分.Text = ModMT1201_Main.gstr変更処理
 
                 '削除処理
-            Case 3
+            Case 削除
                 Me.BackColor = ModMT1201_Main.gcolB削除
                 Me.lbl処理区分.Text = ModMT1201_Main.gstr新規処理
                 Me.lbl処理区分.ForeColor = ModMT1201_Main.gcolF削除
@@ -452,7 +451,7 @@ Partial Public Class mFrmMT1201
     Private Sub sub会社番号判定_Get(ByVal intKaisya As Integer)
         ' An existing company is rejected only in new mode (1); reference mode (0) changes to edit
         ' mode (2) further down.
-        If mint処理区分 = 0 Or mint処理区分 = 2 Or mint処理区分 = 3 Then
+        If mint処理区分 = フリー Or mint処理区分 = 変更 Or mint処理区分 = 削除 Then
         Else
             lbl会社コメント.Text = Format(intKaisya, "000") & " は登録済みです。"
             MsgBox("すでに会社番号登録済みです。", , "注意")
@@ -466,17 +465,17 @@ Partial Public Class mFrmMT1201
 
         lbl会社コメント.Text = ""
         ' Reference mode becomes edit mode once a record has been loaded.
-        If mint処理区分 = 0 Then mint処理区分 = 2
+        If mint処理区分 = フリー Then mint処理区分 = 変更
         '処理区分の設定
         sub処理区分画面設定()
         'Fkey初期化 (true:表示する、 false:表示しない )
-        Fkey(1) = True          '終 了
-        Fkey(3) = True          '取 消
-        Fkey(5) = False         '参 照
-        Fkey(6) = False         '追 加
-        Fkey(7) = True          '変 更
-        Fkey(8) = True          '削 除
-        Fkey(9) = False
+        Fkey(F終了) = True          '終 了
+        Fkey(F中止) = True          '取 消
+        Fkey(Fフリー) = False         '参 照
+        Fkey(F新規) = False         '追 加
+        Fkey(F変更) = True          '変 更
+        Fkey(F削除) = True          '削 除
+        Fkey(F出力) = False
         Fkey(F検索) = False         '検 索
         Fkey(F実行) = True         '実 行
         Fkey(F担当) = True          '担 当
@@ -498,7 +497,7 @@ Partial Public Class mFrmMT1201
     Private Sub sub会社番号判定_Noget(ByVal intKaisya As Integer)
         ' A missing company is accepted only in reference or new mode; edit and delete modes (2,
         ' 3) need an existing record.
-        If mint処理区分 = 0 Or mint処理区分 = 1 Then
+        If mint処理区分 = フリー Or mint処理区分 = 新規 Then
         Else
             lbl会社コメント.Text = Format(intKaisya, "000") & " は未登録です。"
             MsgBox("会社番号は未登録です。", , "注意")
@@ -511,7 +510,7 @@ Partial Public Class mFrmMT1201
         lbl会社コメント.Text = ""
 
         ' A company that was not found always switches the screen to new mode.
-        mint処理区分 = 1
+        mint処理区分 = 新規
         ' Rows 2 to 39 of mudt項目Data follow the screen order, and their mstrNewSet column holds
         ' the default value for a new record.
         txt会社名.Text = mudt項目Data(2).mstrNewSet
@@ -561,14 +560,14 @@ Partial Public Class mFrmMT1201
         sub処理区分画面設定()
 
         'Fkey初期化 (true:表示する、 false:表示しない )
-        Fkey(1) = True          '終 了
+        Fkey(F終了) = True          '終 了
         ' In new mode only 終了 and 実行 stay available until the record is written.
-        Fkey(3) = False         '取 消
-        Fkey(5) = False         '参 照
-        Fkey(6) = False         '追 加
-        Fkey(7) = False         '変 更
-        Fkey(8) = False         '削 除
-        Fkey(9) = False
+        Fkey(F中止) = False         '取 消
+        Fkey(Fフリー) = False         '参 照
+        Fkey(F新規) = False         '追 加
+        Fkey(F変更) = False         '変 更
+        Fkey(F削除) = False         '削 除
+        Fkey(F出力) = False
         Fkey(F検索) = False         '検 索
         Fkey(F実行) = True         '実 行
         Fkey(F担当) = False          '担 当

@@ -24,16 +24,13 @@ Partial Public Class mFrmMT1201
         Me.cntTextBox(8) = Me.txt元号名
         Me.cntTextBox(9) = Me.txt暦差
         Me.cntTextBox(10) = Me.txt締日
-        ' F検索, F実行, F担当 and F設定 are reused here as slot numbers. subXml_to_項目Data passes the same
-        ' constants, so a text box and its XML definition stay paired only while both places use
-        ' the same constant.
-        Me.cntTextBox(F検索) = Me.txt期首
-        Me.cntTextBox(F実行) = Me.txt発注連番
-        Me.cntTextBox(F担当) = Me.txt仕入連番
+        Me.cntTextBox(11) = Me.txt期首
+        Me.cntTextBox(12) = Me.txt発注連番
+        Me.cntTextBox(13) = Me.txt仕入連番
         Me.cntTextBox(14) = Me.txtタグ連番
         Me.cntTextBox(15) = Me.txt移動連番
         Me.cntTextBox(16) = Me.txt売上連番
-        Me.cntTextBox(F設定) = Me.txt請求連番
+        Me.cntTextBox(17) = Me.txt請求連番
         Me.cntTextBox(18) = Me.txt棚卸連番
         Me.cntTextBox(19) = Me.txtロス破棄
         Me.cntTextBox(20) = Me.txt価格設定1
@@ -89,47 +86,47 @@ Partial Public Class mFrmMT1201
         ' =============================
         CntFP.mcntFPintF_FUNC(0) = True
 
-        CntFP.mcntFPintF_FUNC(1) = True
-        CntFP.mcntFPstrL_NAME(1) = "F1"
-        CntFP.mcntFPstrB_NAME(1) = "終了"
-        CntFP.mcntFPcolBColor(1) = Color.LightCoral
-        CntFP.mcntFPcolFColor(1) = Color.Black
+        CntFP.mcntFPintF_FUNC(F終了) = True
+        CntFP.mcntFPstrL_NAME(F終了) = "F1"
+        CntFP.mcntFPstrB_NAME(F終了) = "終了"
+        CntFP.mcntFPcolBColor(F終了) = Color.LightCoral
+        CntFP.mcntFPcolFColor(F終了) = Color.Black
 
-        CntFP.mcntFPintF_FUNC(3) = False
-        CntFP.mcntFPstrL_NAME(3) = "F3"
-        CntFP.mcntFPstrB_NAME(3) = "中止"
-        CntFP.mcntFPcolBColor(3) = Color.LightPink
-        CntFP.mcntFPcolFColor(3) = Color.Red
+        CntFP.mcntFPintF_FUNC(F中止) = False
+        CntFP.mcntFPstrL_NAME(F中止) = "F3"
+        CntFP.mcntFPstrB_NAME(F中止) = "中止"
+        CntFP.mcntFPcolBColor(F中止) = Color.LightPink
+        CntFP.mcntFPcolFColor(F中止) = Color.Red
 
-        CntFP.mcntFPintF_FUNC(5) = True
-        CntFP.mcntFPstrL_NAME(5) = "F5"
-        CntFP.mcntFPstrB_NAME(5) = "フリー"
-        CntFP.mcntFPcolBColor(5) = gcolBフリー
-        CntFP.mcntFPcolFColor(5) = gcolFフリー
+        CntFP.mcntFPintF_FUNC(Fフリー) = True
+        CntFP.mcntFPstrL_NAME(Fフリー) = "F5"
+        CntFP.mcntFPstrB_NAME(Fフリー) = "フリー"
+        CntFP.mcntFPcolBColor(Fフリー) = gcolBフリー
+        CntFP.mcntFPcolFColor(Fフリー) = gcolFフリー
 
-        CntFP.mcntFPintF_FUNC(6) = True
-        CntFP.mcntFPstrL_NAME(6) = "F6"
-        CntFP.mcntFPstrB_NAME(6) = "新規"
-        CntFP.mcntFPcolBColor(6) = gcolB新規
-        CntFP.mcntFPcolFColor(6) = gcolF新規
+        CntFP.mcntFPintF_FUNC(F新規) = True
+        CntFP.mcntFPstrL_NAME(F新規) = "F6"
+        CntFP.mcntFPstrB_NAME(F新規) = "新規"
+        CntFP.mcntFPcolBColor(F新規) = gcolB新規
+        CntFP.mcntFPcolFColor(F新規) = gcolF新規
 
-        CntFP.mcntFPintF_FUNC(7) = True
-        CntFP.mcntFPstrL_NAME(7) = "F7"
-        CntFP.mcntFPstrB_NAME(7) = "変更"
-        CntFP.mcntFPcolBColor(7) = gcolB変更
-        CntFP.mcntFPcolFColor(7) = gcolF変更
+        CntFP.mcntFPintF_FUNC(F変更) = True
+        CntFP.mcntFPstrL_NAME(F変更) = "F7"
+        CntFP.mcntFPstrB_NAME(F変更) = "変更"
+        CntFP.mcntFPcolBColor(F変更) = gcolB変更
+        CntFP.mcntFPcolFColor(F変更) = gcolF変更
 
-        CntFP.mcntFPintF_FUNC(8) = True
-        CntFP.mcntFPstrL_NAME(8) = "F8"
-        CntFP.mcntFPstrB_NAME(8) = "削除"
-        CntFP.mcntFPcolBColor(8) = gcolB削除
-        CntFP.mcntFPcolFColor(8) = gcolF削除
+        CntFP.mcntFPintF_FUNC(F削除) = True
+        CntFP.mcntFPstrL_NAME(F削除) = "F8"
+        CntFP.mcntFPstrB_NAME(F削除) = "削除"
+        CntFP.mcntFPcolBColor(F削除) = gcolB削除
+        CntFP.mcntFPcolFColor(F削除) = gcolF削除
 
-        CntFP.mcntFPintF_FUNC(9) = False
-        CntFP.mcntFPstrL_NAME(9) = "F9"
-        CntFP.mcntFPstrB_NAME(9) = "出力"
-        CntFP.mcntFPcolBColor(9) = gcolB印字
-        CntFP.mcntFPcolFColor(9) = gcolF印字
+        CntFP.mcntFPintF_FUNC(F出力) = False
+        CntFP.mcntFPstrL_NAME(F出力) = "F9"
+        CntFP.mcntFPstrB_NAME(F出力) = "出力"
+        CntFP.mcntFPcolBColor(F出力) = gcolB印字
+        CntFP.mcntFPcolFColor(F出力) = gcolF印字
 
         CntFP.mcntFPintF_FUNC(F検索) = False
         CntFP.mcntFPstrL_NAME(F検索) = "F11"
@@ -170,7 +167,7 @@ Partial Public Class mFrmMT1201
 
         ' =============================
         ' 処理区分の初期化
-        mint処理区分 = 0
+        mint処理区分 = フリー
         ' 画面設定の初期化
         Call sub処理区分画面設定()
 
@@ -465,13 +462,13 @@ Partial Public Class mFrmMT1201
         Call sub各項目定義変換処理(arr, 10)
 
         arr = Split(mXml画面定義.Xml期首, ",")
-        Call sub各項目定義変換処理(arr, F検索)
+        Call sub各項目定義変換処理(arr, 11)
 
         arr = Split(mXml画面定義.Xml発注連番, ",")
-        Call sub各項目定義変換処理(arr, F実行)
+        Call sub各項目定義変換処理(arr, 12)
 
         arr = Split(mXml画面定義.Xml仕入連番, ",")
-        Call sub各項目定義変換処理(arr, F担当)
+        Call sub各項目定義変換処理(arr, 13)
 
         arr = Split(mXml画面定義.Xmlタグ連番, ",")
         Call sub各項目定義変換処理(arr, 14)
@@ -483,7 +480,7 @@ Partial Public Class mFrmMT1201
         Call sub各項目定義変換処理(arr, 16)
 
         arr = Split(mXml画面定義.Xml請求連番, ",")
-        Call sub各項目定義変換処理(arr, F設定)
+        Call sub各項目定義変換処理(arr, 17)
 
         arr = Split(mXml画面定義.Xml棚卸連番, ",")
         Call sub各項目定義変換処理(arr, 18)

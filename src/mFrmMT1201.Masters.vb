@@ -243,9 +243,9 @@ Partial Class mFrmMT1201
         End If
 
         ' Mode 1 is new, mode 2 is change and 削除 (3) is delete.
-        If mint処理区分 = 1 Then
+        If mint処理区分 = 新規 Then
             strMODE = "　新規登録処理　を実行してもいいですか？　"
-        ElseIf mint処理区分 = 2 Then
+        ElseIf mint処理区分 = 変更 Then
             strMODE = "　変更登録処理　を実行してもいいですか？　"
         ElseIf mint処理区分 = 削除 Then
             strMODE = "　削除処理　を実行してもいいですか？　"
@@ -268,7 +268,7 @@ SKIP_実行処理:
         ' mintKaisya, while a change or delete needs one to exist. Either mismatch means another
         ' user acted during the edit.
         blnRc = gobjSystm.fncシステム_get()
-        If mint処理区分 = 1 Then
+        If mint処理区分 = 新規 Then
 
             '---------------------------------------------------
             '--           新規登録処理          --
@@ -295,7 +295,7 @@ SKIP_実行処理:
                 GoTo SKIP_実行終了処理
             End If
 
-            If mint処理区分 = 2 Then
+            If mint処理区分 = 変更 Then
 
                 '---------------------------------------------------
                 '--           変更処理           --
@@ -312,9 +312,9 @@ SKIP_実行処理:
 
 SKIP_実行終了処理:
         If blnRc = True Then
-            If mint処理区分 = 1 Then
+            If mint処理区分 = 新規 Then
                 CntFP.mcntFPstrMsg = "会社番号 : " & mintKaisya & " を新規登録しました。"
-            ElseIf mint処理区分 = 2 Then
+            ElseIf mint処理区分 = 変更 Then
                 CntFP.mcntFPstrMsg = "会社番号 : " & mintKaisya & " を変更登録しました。"
             ElseIf mint処理区分 = 削除 Then
                 CntFP.mcntFPstrMsg = "会社番号 : " & mintKaisya & " を削除しました。"

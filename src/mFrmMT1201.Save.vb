@@ -92,7 +92,7 @@ Partial Public Class mFrmMT1201
             End If
 
             '期首
-            If mbln有効(F検索) Then
+            If mbln有効(11) Then
                 If txt期首.Text = "" Then
                     .mintHAJIME = 0
                 Else
@@ -101,7 +101,7 @@ Partial Public Class mFrmMT1201
             End If
 
             '発注連番
-            If mbln有効(F実行) Then
+            If mbln有効(12) Then
                 If txt発注連番.Text = "" Then
                     .mintHABAN = 0
                 Else
@@ -110,7 +110,7 @@ Partial Public Class mFrmMT1201
             End If
 
             '仕入連番
-            If mbln有効(F担当) Then
+            If mbln有効(13) Then
                 If txt仕入連番.Text = "" Then
                     .mintSNBAN = 0
                 Else
@@ -146,7 +146,7 @@ Partial Public Class mFrmMT1201
             End If
 
             '請求連番
-            If mbln有効(F設定) Then
+            If mbln有効(17) Then
                 If txt請求連番.Text = "" Then
                     .mintSEIKY = 0
                 Else
