@@ -59,7 +59,7 @@ Public Class FrmMT1201_設定
         End If
     End Sub
 
-    Private Sub FrmMT1201_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp
+    Private Sub FrmMT1201_設定_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp
 
     End Sub
 

@@ -401,8 +401,8 @@ Partial Public Class mFrmMT1201
     '会社番号のLostフォーカスプロシージャ
     Private Sub subtxt会社_LostFocus_sub()
         Dim mfncret As Boolean
-        Dim mintDDdefaultButton As DialogResult
-        Dim mintKaisya As Integer
+        Dim ret As DialogResult
+        Dim intKaisya As Integer
         Dim mstrMsg新規 As String
 
 
@@ -423,23 +423,23 @@ Partial Public Class mFrmMT1201
         Else
             ' Only the first five characters are used; non-numeric text makes the Integer
             ' conversion throw InvalidCastException.
-            mintKaisya = CType(Mid(txt会社番号.Text, 1, 5), Integer)
+            intKaisya = CType(Mid(txt会社番号.Text, 1, 5), Integer)
             'システムマスターの読処理・・・
             ModMT1201_Main.gobjSystm.mudtSYSTM = New clsSYSTM.mclsSYSTM.Data(0) {}   'レイアウト情報の初期化
-            ModMT1201_Main.gobjSystm.mudtSYSTM(0).mintKAISYA = mintKaisya
+            ModMT1201_Main.gobjSystm.mudtSYSTM(0).mintKAISYA = intKaisya
             mfncret = ModMT1201_Main.gobjSystm.fncシステム_get()
 
             '伝票マスター検索（処理区分にかかわらず検索）
             If mfncret = True Then
-                Call sub会社番号判定_Get(mintKaisya)
+                Call sub会社番号判定_Get(intKaisya)
             Else
                 ' The default button is No (Button2), so pressing Enter does not start a new
                 ' record; choosing No ends the whole application through End.
-                mintDDdefaultButton = MessageBox.Show(mstrMsg新規, "確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
-                If mintDDdefaultButton = DialogResult.No Then
+                ret = MessageBox.Show(mstrMsg新規, "確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
+                If ret = DialogResult.No Then
                     End
                 End If
-                Call sub会社番号判定_Noget(mintKaisya)
+                Call sub会社番号判定_Noget(intKaisya)
             End If
         End If
 

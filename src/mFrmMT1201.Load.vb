@@ -60,9 +60,7 @@ Partial Public Class mFrmMT1201
         For intI As Integer = 1 To mintMax_項目
             AddHandler cntTextBox(intI).Leave, AddressOf subTextBox_Leave
             AddHandler cntTextBox(intI).GotFocus, AddressOf subTextBox_GotFocus
-            ' Each slot must hold an NnsTextBox, because this cast and the casts in
-            ' subTextBox_Leave fail for any other control type.
-            AddHandler CType(cntTextBox(intI), NnsTextBox.NnsTextBox).MouseClick, AddressOf subTextBox_MouseClick
+            AddHandler cntTextBox(intI).MouseClick, AddressOf subTextBox_MouseClick
         Next
 
         ' =============================
@@ -271,11 +269,11 @@ Partial Public Class mFrmMT1201
         Else
 
             If Me.ActiveControl.Text = "" Then
-                Me.ActiveControl.Text = CStr(0)
+                Me.ActiveControl.Text = "0"
                 intTag = 0
             End If
 
-            Index = CInt(CType(sender, NnsTextBox.NnsTextBox).Tag)
+            Index = CInt(NnsTxt.Tag)
             ' Only items whose XML definition gives a positive tag are range-checked. sub入力制限 acts
             ' only on tag 10.
             intTag = mudt項目Data(Index).mintTag
@@ -290,7 +288,7 @@ Partial Public Class mFrmMT1201
 
         ' TabIndex is used both as the cntTextBox slot and for the comparison with gintLastWelvolor, so
         ' each box's TabIndex must equal its slot number.
-        Dim intP As Integer = CType(sender, NnsTextBox.NnsTextBox).TabIndex
+        Dim intP As Integer = NnsTxt.TabIndex
 
         ' 020717
         mconCONTROL = Me.ActiveControl
@@ -372,19 +370,9 @@ Partial Public Class mFrmMT1201
             ' The definition file is read as Shift_JIS and must be saved in that encoding.
             Dim sr As StreamReader = New StreamReader(mstrXml画面定義_File, Shift_JIS)
             Try
-                Dim tempObj As Object
-                tempObj = serializer.Deserialize(sr)
-                Dim tempXml画面定義 As mFrmMT1201.XmlData
-                ' If Deserialize returns Nothing, mXml画面定義 is left as Nothing. The member access
-                ' in subXml_to_項目Data then throws and ends up in the Catch below.
-                If tempObj Is Nothing Then
-                    tempXml画面定義 = Nothing
-                Else
-                    tempXml画面定義 = CType(tempObj, mFrmMT1201.XmlData)
-                End If
                 ' The definition must be stored before the next two calls, because both read
                 ' mXml画面定義.
-                Me.mXml画面定義 = tempXml画面定義
+                Me.mXml画面定義 = CType(serializer.Deserialize(sr), mFrmMT1201.XmlData)
                 sr.Close()
 
                 'Xml_画面定義>>　項目データへKeatchコピー

@@ -379,7 +379,6 @@ Partial Public Class mFrmMT1201
     Private Function fnc変更処理() As Boolean
         ' Updates the existing company record. Unlike registration, every field is copied without
         ' checking mbln有効, and the record is not reset first.
-        Dim blnRet As Boolean
         Dim strWork As String
 
         gobjSystm.mlngTANTO = glngIni担当者
@@ -591,9 +590,7 @@ Partial Public Class mFrmMT1201
 
         '更新用に追加
 
-        blnRet = gobjSystm.fncシステム_変更()
-
-        fnc変更処理 = blnRet
+        fnc変更処理 = gobjSystm.fncシステム_変更()
 
     End Function
 
@@ -605,7 +602,6 @@ Partial Public Class mFrmMT1201
     '----------------------------------------------------------------------
     Private Function fnc削除処理() As Boolean
         ' Deletes the company record only after the supervisor password is entered.
-        Dim blnRet As Boolean
 
         ' ShowDialog blocks until the password dialog closes, so mintPassWord is read only after
         ' the user has answered.
@@ -623,9 +619,7 @@ Partial Public Class mFrmMT1201
             End With
 
             '削除用に追加
-            blnRet = gobjSystm.fncシステム_削除()
-
-            fnc削除処理 = blnRet
+            fnc削除処理 = gobjSystm.fncシステム_削除()
         Else
             ' A wrong password shows the message and skips the delete.
             MsgBox("パスワードが違います。処理を終了します。")

@@ -8,7 +8,6 @@ Partial Public Class mFrmMT1201
         ' Lookup runs on the text as typed, before reformatting.
         Call subZIPMF_Get()
         Dim W_txt郵便番号 As String = txt郵便番号.Text.Replace("-", "") '郵便番号
-        Dim W_元郵便番号 As String = txt郵便番号.Text
         ' VB treats a Nothing string as "", so an empty or dash-only code exits unchanged.
         If W_txt郵便番号 = Nothing Then
             Exit Sub
@@ -27,7 +26,7 @@ Partial Public Class mFrmMT1201
         CType(sender, TextBox).SelectAll()
     End Sub
 
-    Private Sub NnsTextBox4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt棚卸伝票行数.TextChanged
+    Private Sub txt棚卸伝票行数_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt棚卸伝票行数.TextChanged
 
     End Sub
 End Class
